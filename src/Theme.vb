@@ -29,8 +29,8 @@ Public MustInherit Class CarbonFiberControl
     Protected Sub New(ParamArray defaults As Bloom())
         SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or
                  ControlStyles.ResizeRedraw Or ControlStyles.SupportsTransparentBackColor, True)
-        For Each Color In defaults
-            Me.Defaults(Color.Name) = Color.Value
+        For Each Entry In defaults
+            Me.Defaults(Entry.Name) = Entry.Value
         Next
         Font = New Font("Verdana", 8.0!)
         ForeColor = Pal("Text")
