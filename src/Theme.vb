@@ -90,6 +90,15 @@ Public MustInherit Class CarbonFiberControl
         Return Path
     End Function
 
+    ''' <summary>Fills the whole control's body with the given colour and draws its border.</summary>
+    Protected Sub DrawBody(g As Graphics, back As Color)
+        g.SmoothingMode = SmoothingMode.AntiAlias
+        Using Brush As New SolidBrush(back), Border As New Pen(Pal("Border")), Path = Shape(New Rectangle(0, 0, Width - 1, Height - 1))
+            g.FillPath(Brush, Path)
+            g.DrawPath(Border, Path)
+        End Using
+    End Sub
+
     ''' <summary>Draws Image (when set) and then the text, in the given area.</summary>
     Protected Sub DrawContent(g As Graphics, area As Rectangle, text As String, align As StringAlignment)
         If Image IsNot Nothing Then
@@ -211,12 +220,7 @@ Public Class CarbonFiberButton
     End Sub
 
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
-        e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
-        Using Back As New SolidBrush(If(Enabled AndAlso State.HasValue, State.Value, Pal("Back"))), Border As New Pen(Pal("Border")),
-              Path = Shape(New Rectangle(0, 0, Width - 1, Height - 1))
-            e.Graphics.FillPath(Back, Path)
-            e.Graphics.DrawPath(Border, Path)
-        End Using
+        DrawBody(e.Graphics, If(Enabled AndAlso State.HasValue, State.Value, Pal("Back")))
         DrawContent(e.Graphics, New Rectangle(4, 0, Width - 8, Height), Text, StringAlignment.Center)
     End Sub
 
@@ -338,11 +342,7 @@ Public Class CarbonFiberTextBox
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
         Box.BackColor = Pal("Back")
         Box.ForeColor = ForeColor
-        e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
-        Using Back As New SolidBrush(Pal("Back")), Border As New Pen(Pal("Border")), Path = Shape(New Rectangle(0, 0, Width - 1, Height - 1))
-            e.Graphics.FillPath(Back, Path)
-            e.Graphics.DrawPath(Border, Path)
-        End Using
+        DrawBody(e.Graphics, Pal("Back"))
         If Image IsNot Nothing Then e.Graphics.DrawImage(Image, Width - 20, (Height - 16) \ 2, 16, 16)
     End Sub
 End Class
@@ -375,11 +375,8 @@ Public Class CarbonFiberControlButton
 
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
         Dim g = e.Graphics
-        g.SmoothingMode = SmoothingMode.AntiAlias
-        Using Back As New SolidBrush(Pal("Back")), Border As New Pen(Pal("Border")), Glyph As New Pen(ForeColor, 2),
-              Path = Shape(New Rectangle(0, 0, Width - 1, Height - 1))
-            g.FillPath(Back, Path)
-            g.DrawPath(Border, Path)
+        DrawBody(g, Pal("Back"))
+        Using Glyph As New Pen(ForeColor, 2)
             Dim X = Width \ 2, Y = Height \ 2
             If StateClose Then
                 g.DrawLine(Glyph, X - 4, Y - 4, X + 4, Y + 4)
