@@ -8,6 +8,8 @@ Imports System.Net
 Public Class Form1
 
     Private Sub CarbonFiberButton1_Click(sender As Object, e As EventArgs) Handles CarbonFiberButton1.Click
+        ' Disabled here, on the UI thread, so a quick second click cannot start another lookup.
+        CarbonFiberButton1.Enabled = False
         ' The download blocks, so it runs off the UI thread; IsBackground lets the process exit
         ' while a request is still pending.
         Dim Info As New Thread(AddressOf GrabInfo)
@@ -20,23 +22,35 @@ Public Class Form1
     ''' overlapping lookup.
     ''' </summary>
     Sub GrabInfo()
+        ' The controls belong to the UI thread: this worker reads and sets them only through Invoke.
+        Dim Address As String = Nothing
+        Invoke(Sub()
+                   CarbonFiberButton1.Enabled = False
+                   CarbonFiberTextBox1.Enabled = False
+                   CarbonFiberTextBox2.Enabled = False
+                   CarbonFiberTextBox2.Text = ""
+                   Address = CarbonFiberTextBox1.Text
+               End Sub)
 
-        CarbonFiberButton1.Enabled = False
-        CarbonFiberTextBox1.Enabled = False
-        CarbonFiberTextBox2.Enabled = False
-        CarbonFiberTextBox2.Text = ""
-
-        Using web As New WebClient
-            ' The reply is one CSV record. Every comma becomes a line break and quotes are
-            ' dropped, e.g. "success","Spain" shows as two lines; a comma inside a field also
-            ' splits it.
-            CarbonFiberTextBox2.Text = web.DownloadString("http://ip-api.com/csv/" & CarbonFiberTextBox1.Text).Replace(",", vbNewLine).Replace("""", "")
-        End Using
+        Try
+            Using web As New WebClient
+                ' The reply is one CSV record. Every comma becomes a line break and quotes are
+                ' dropped, e.g. "success","Spain" shows as two lines; a comma inside a field also
+                ' splits it.
+                Dim Reply = web.DownloadString("http://ip-api.com/csv/" & Address).Replace(",", vbNewLine).Replace("""", "")
+                Invoke(Sub() CarbonFiberTextBox2.Text = Reply)
+            End Using
+        Catch ex As WebException
+            ' No network or an error status: the output box says so and the controls come back.
+            Invoke(Sub() CarbonFiberTextBox2.Text = "No se pudo coger la info:" & vbNewLine & ex.Message)
+        End Try
 
         'Done.
-        CarbonFiberButton1.Enabled = True
-        CarbonFiberTextBox1.Enabled = True
-        CarbonFiberTextBox2.Enabled = True
+        Invoke(Sub()
+                   CarbonFiberButton1.Enabled = True
+                   CarbonFiberTextBox1.Enabled = True
+                   CarbonFiberTextBox2.Enabled = True
+               End Sub)
     End Sub
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Control.CheckForIllegalCrossThreadCalls = False

@@ -86,10 +86,26 @@ Public Class Form1Tests
         WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:8099")
         Dim Input = Find("CarbonFiberTextBox1"), Output = Find("CarbonFiberTextBox2"), Button = Find("CarbonFiberButton1")
         Input.Text = address
+        ' The worker may change the controls only through the UI thread, the one this test runs on.
+        Dim Threads As New HashSet(Of Integer)
+        AddHandler Output.TextChanged, Sub() Threads.Add(Threading.Thread.CurrentThread.ManagedThreadId)
         Click(Button)
         WaitUntil(Function() Button.Enabled AndAlso Output.Text <> "")
         Dim Lines = Output.Text.Split({vbNewLine}, StringSplitOptions.None)
         Assert.Equal({status, second, address}, {Lines.First(), Lines(1), Lines.Last()})
+        Assert.True(Input.Enabled AndAlso Output.Enabled)
+        Assert.Equal({Threading.Thread.CurrentThread.ManagedThreadId}, Threads)
+    End Sub
+
+    <Fact>
+    Sub CogerInfo_ShowsTheErrorAndGivesTheControlsBackWhenTheServiceIsUnreachable()
+        ' Nothing listens on port 1 of this machine.
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:1")
+        Dim Input = Find("CarbonFiberTextBox1"), Output = Find("CarbonFiberTextBox2"), Button = Find("CarbonFiberButton1")
+        Input.Text = "81.2.69.142"
+        Click(Button)
+        WaitUntil(Function() Button.Enabled)
+        Assert.StartsWith("No se pudo coger la info:" & vbNewLine, Output.Text)
         Assert.True(Input.Enabled AndAlso Output.Enabled)
     End Sub
 
