@@ -186,7 +186,7 @@ Public Class CarbonFiberTheme
 
     Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
         MyBase.OnMouseMove(e)
-        If DragStart Is Nothing Then Return
+        If DragStart Is Nothing OrElse e.Button <> MouseButtons.Left Then Return
         Dim Form = FindForm()
         Dim Dx = e.X - DragStart.Value.X, Dy = e.Y - DragStart.Value.Y
         Dim Bounds = Form.Bounds
