@@ -33,7 +33,7 @@ Public MustInherit Class CarbonFiberControl
             Me.Defaults(Entry.Name) = Entry.Value
         Next
         Font = New Font("Verdana", 8.0!)
-        ForeColor = Pal("Text")
+        ForeColor = PaletteColor("Text")
     End Sub
 
     Property Colors As Bloom()
@@ -71,7 +71,7 @@ Public MustInherit Class CarbonFiberControl
         End Set
     End Property
 
-    Protected Function Pal(name As String) As Color
+    Protected Function PaletteColor(name As String) As Color
         Return If(Palette.ContainsKey(name), Palette(name), Defaults(name))
     End Function
 
@@ -93,7 +93,7 @@ Public MustInherit Class CarbonFiberControl
     ''' <summary>Fills the whole control's body with the given colour and draws its border.</summary>
     Protected Sub DrawBody(g As Graphics, back As Color)
         g.SmoothingMode = SmoothingMode.AntiAlias
-        Using Brush As New SolidBrush(back), Border As New Pen(Pal("Border")), Path = Shape(New Rectangle(0, 0, Width - 1, Height - 1))
+        Using Brush As New SolidBrush(back), Border As New Pen(PaletteColor("Border")), Path = Shape(New Rectangle(0, 0, Width - 1, Height - 1))
             g.FillPath(Brush, Path)
             g.DrawPath(Border, Path)
         End Using
@@ -106,7 +106,7 @@ Public MustInherit Class CarbonFiberControl
             area = New Rectangle(area.X + 20, area.Y, area.Width - 20, area.Height)
         End If
         Using Format As New StringFormat With {.Alignment = align, .LineAlignment = StringAlignment.Center},
-              Brush As New SolidBrush(If(Enabled, ForeColor, Pal("Disabled")))
+              Brush As New SolidBrush(If(Enabled, ForeColor, PaletteColor("Disabled")))
             g.DrawString(text, Font, Brush, area, Format)
         End Using
     End Sub
@@ -154,8 +154,8 @@ Public Class CarbonFiberTheme
         g.SmoothingMode = SmoothingMode.AntiAlias
         If Not NoRounding Then g.Clear(TransparencyKey)
         Dim Body = New Rectangle(0, 0, Width - 1, Height - 1)
-        Using Fibre As New HatchBrush(HatchStyle.SmallCheckerBoard, Pal("Fibre"), BackColor), Title As New SolidBrush(Pal("Title")),
-              Border As New Pen(Pal("Border")), Path = Shape(Body)
+        Using Fibre As New HatchBrush(HatchStyle.SmallCheckerBoard, PaletteColor("Fibre"), BackColor), Title As New SolidBrush(PaletteColor("Title")),
+              Border As New Pen(PaletteColor("Border")), Path = Shape(Body)
             g.FillPath(Fibre, Path)
             g.SetClip(New Rectangle(0, 0, Width, TitleHeight))
             g.FillPath(Title, Path)
@@ -212,7 +212,7 @@ End Class
 Public Class CarbonFiberButton
     Inherits CarbonFiberControl
 
-    Private State As Color? = Nothing
+    Private StateColor As Color?
 
     Sub New()
         MyBase.New(New Bloom("Text", Color.White), New Bloom("Disabled", Color.Gray), New Bloom("Back", Color.FromArgb(40, 40, 40)),
@@ -220,28 +220,28 @@ Public Class CarbonFiberButton
     End Sub
 
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
-        DrawBody(e.Graphics, If(Enabled AndAlso State.HasValue, State.Value, Pal("Back")))
+        DrawBody(e.Graphics, If(Enabled AndAlso StateColor.HasValue, StateColor.Value, PaletteColor("Back")))
         DrawContent(e.Graphics, New Rectangle(4, 0, Width - 8, Height), Text, StringAlignment.Center)
     End Sub
 
     Protected Overrides Sub OnMouseEnter(e As EventArgs)
         MyBase.OnMouseEnter(e)
-        State = Pal("Hover") : Invalidate()
+        StateColor = PaletteColor("Hover") : Invalidate()
     End Sub
 
     Protected Overrides Sub OnMouseLeave(e As EventArgs)
         MyBase.OnMouseLeave(e)
-        State = Nothing : Invalidate()
+        StateColor = Nothing : Invalidate()
     End Sub
 
     Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
         MyBase.OnMouseDown(e)
-        State = Pal("Down") : Invalidate()
+        StateColor = PaletteColor("Down") : Invalidate()
     End Sub
 
     Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
         MyBase.OnMouseUp(e)
-        State = Pal("Hover") : Invalidate()
+        StateColor = PaletteColor("Hover") : Invalidate()
     End Sub
 
     Protected Overrides Sub OnEnabledChanged(e As EventArgs)
@@ -340,9 +340,9 @@ Public Class CarbonFiberTextBox
     End Sub
 
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
-        Box.BackColor = Pal("Back")
+        Box.BackColor = PaletteColor("Back")
         Box.ForeColor = ForeColor
-        DrawBody(e.Graphics, Pal("Back"))
+        DrawBody(e.Graphics, PaletteColor("Back"))
         If Image IsNot Nothing Then e.Graphics.DrawImage(Image, Width - 20, (Height - 16) \ 2, 16, 16)
     End Sub
 End Class
@@ -375,7 +375,7 @@ Public Class CarbonFiberControlButton
 
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
         Dim g = e.Graphics
-        DrawBody(g, Pal("Back"))
+        DrawBody(g, PaletteColor("Back"))
         Using Glyph As New Pen(ForeColor, 2)
             Dim X = Width \ 2, Y = Height \ 2
             If StateClose Then
